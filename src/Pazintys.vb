@@ -124,7 +124,7 @@ Public Class Pazintys
                     DataGridView1.Rows.Add(row)
                 Next
 
-                DataGridView1.Sort(DataGridView1.Columns(2), System.ComponentModel.ListSortDirection.Descending)
+                DataGridView1.Sort(DataGridView1.Columns(1), System.ComponentModel.ListSortDirection.Descending)
             End If
 
         End If
