@@ -114,13 +114,13 @@ Public Class Pazintys
 
             If wc.Count > 0 Then
                 For Each item In wc
-                    Dim ss(2) As String
+                    Dim ss(2) As Object
                     ss(0) = item.zodis
                     ss(1) = item.repetition
                     ' Density is kept as 0–100, and the P format multiplies by 100 again.
                     ss(2) = Format(item.density / 100, "P")
 
-                    Dim row As String() = ss
+                    Dim row As Object() = ss
                     DataGridView1.Rows.Add(row)
                 Next
 
