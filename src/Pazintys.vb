@@ -10,9 +10,7 @@ Public Class Pazintys
         Dim w As String = ""
         Dim wc As Collection = New Collection
 
-        Dim a As Integer
         Dim b As Integer
-        Dim pvz As Integer
         Dim zodziai() As String
         Dim rastas As Boolean
         Dim pos As Integer
@@ -28,9 +26,6 @@ Public Class Pazintys
         Dim tekstas As String = RichTextBox1.Text
         tekstas = tekstas.Trim
 
-        pvz = tekstas.Length
-        Dim index As Integer
-
         'pasalinam html tagus
         If CheckBox1.Checked Then
             tekstas = System.Text.RegularExpressions.Regex.Replace(tekstas, "<(.|\n)*?>", String.Empty)
@@ -45,7 +40,6 @@ Public Class Pazintys
             If Char.IsLetterOrDigit(c) Then
                 w &= c
             Else
-                index += 1
                 ' A run of separators becomes one space, so Split leaves no empty entries.
                 If w.Length > 0 Then
                     If w.Last = " " Then
@@ -57,7 +51,6 @@ Public Class Pazintys
         Next
 
         w = w.Trim
-        a = w.Count
 
         zodziai = w.Split(Nothing)
 
