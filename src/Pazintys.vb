@@ -35,8 +35,7 @@ Public Class Pazintys
         RichTextBox2.Text = " " & RichTextBox2.Text & " "
 
         'skaidom tekstas i zodzius
-        Dim tc() As Char = tekstas.ToCharArray
-        For Each c As Char In tc
+        For Each c As Char In tekstas
             If Char.IsLetterOrDigit(c) Then
                 w &= c
             Else
@@ -113,8 +112,7 @@ Public Class Pazintys
                     ' Density is kept as 0–100, and the P format multiplies by 100 again.
                     ss(2) = Format(item.density / 100, "P")
 
-                    Dim row As Object() = ss
-                    DataGridView1.Rows.Add(row)
+                    DataGridView1.Rows.Add(ss)
                 Next
 
                 DataGridView1.Sort(DataGridView1.Columns(1), System.ComponentModel.ListSortDirection.Descending)
