@@ -10,11 +10,11 @@ Public Class Pazintys
         Dim w As String = ""
         Dim wc As Collection = New Collection
 
-        Dim b As Integer
+        Dim zodziuSkaicius As Integer
         Dim zodziai() As String
         Dim rastas As Boolean
         Dim pos As Integer
-        Dim tarpai As Integer = 0
+        Dim stopZodziuSkaicius As Integer = 0
 
         DataGridView1.RowCount = 0
         DataGridView1.SelectAll()
@@ -56,13 +56,13 @@ Public Class Pazintys
         ' Splitting an empty string still yields one element, so empty text must count as zero
         ' words.
         If w = "" Then
-            b = 0
+            zodziuSkaicius = 0
         Else
-            b = zodziai.Count
+            zodziuSkaicius = zodziai.Count
         End If
 
         Dim cz As Zodelis
-        If b = 0 Then
+        If zodziuSkaicius = 0 Then
         Else
             For Each s In zodziai
                 'tikrinam ar stop zodis
@@ -89,18 +89,18 @@ Public Class Pazintys
                         cz = wc.Item(s)
                         wc.Remove(s)
                         cz.repetition += 1
-                        ' Density is taken against b, the total word count including stop words: 3
-                        ' repeats among 10 words gives 30.
-                        cz.density = (cz.repetition * 100) / b
+                        ' Density is taken against zodziuSkaicius, the total word count including
+                        ' stop words: 3 repeats among 10 words gives 30.
+                        cz.density = (cz.repetition * 100) / zodziuSkaicius
 
                     Else
                         cz.zodis = s
                         cz.repetition = 1
-                        cz.density = 100 / b
+                        cz.density = 100 / zodziuSkaicius
                     End If
                     wc.Add(cz, s)
                 Else
-                    tarpai += 1
+                    stopZodziuSkaicius += 1
                 End If
             Next
 
@@ -121,9 +121,9 @@ Public Class Pazintys
         End If
 
         If CheckBox2.Checked Then
-            Label4.Text = "Words: " & b & ". Stop words: " & tarpai
+            Label4.Text = "Words: " & zodziuSkaicius & ". Stop words: " & stopZodziuSkaicius
         Else
-            Label4.Text = "Words: " & b
+            Label4.Text = "Words: " & zodziuSkaicius
         End If
 
         ' Removes the padding added before the split; the two steps must stay paired.
